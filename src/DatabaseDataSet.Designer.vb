@@ -915,3 +915,136 @@ Partial Public Class DatabaseDataSet
         End Property
     End Class
 End Class
+
+Namespace DataSetTableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to save Table1.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class Table1TableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private _adapter As OleDb.OleDbDataAdapter
+        
+        Private _clearBeforeFill As Boolean
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private ReadOnly Property Adapter() As OleDb.OleDbDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitAdapter()
+            Dim connection As OleDb.OleDbConnection = New OleDb.OleDbConnection()
+            connection.ConnectionString = Global.chestionare.My.MySettings.Default.Database1ConnectionString
+            Me._adapter = New OleDb.OleDbDataAdapter("SELECT * FROM [Table1]", connection)
+            Dim builder As OleDb.OleDbCommandBuilder = New OleDb.OleDbCommandBuilder(Me._adapter)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Overridable Function Update(ByVal dataRows() As Global.System.Data.DataRow) As Integer
+            Return Me.Adapter.Update(dataRows)
+        End Function
+    End Class
+    
+    '''<summary>
+    '''TableAdapterManager is used to coordinate TableAdapters in the dataset to enable Hierarchical Update scenarios
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class TableAdapterManager
+        Inherits Global.System.ComponentModel.Component
+        
+        Private _updateOrder As UpdateOrderOption
+        
+        Private _table1TableAdapter As Table1TableAdapter
+        
+        Private _backupDataSetBeforeUpdate As Boolean
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property UpdateOrder() As UpdateOrderOption
+            Get
+                Return Me._updateOrder
+            End Get
+            Set
+                Me._updateOrder = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Table1TableAdapter() As Table1TableAdapter
+            Get
+                Return Me._table1TableAdapter
+            End Get
+            Set
+                Me._table1TableAdapter = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property BackupDataSetBeforeUpdate() As Boolean
+            Get
+                Return Me._backupDataSetBeforeUpdate
+            End Get
+            Set
+                Me._backupDataSetBeforeUpdate = value
+            End Set
+        End Property
+        
+        '''<summary>
+        '''Update all changes to the dataset: inserted rows first, then updated, then deleted.
+        '''</summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function UpdateAll(ByVal dataSet As DatabaseDataSet) As Integer
+            If (dataSet Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("dataSet")
+            End If
+            If (dataSet.HasChanges = false) Then
+                Return 0
+            End If
+            Dim backupDataSet As Global.System.Data.DataSet = Nothing
+            If Me.BackupDataSetBeforeUpdate Then
+                backupDataSet = New Global.System.Data.DataSet()
+                backupDataSet.Merge(dataSet)
+            End If
+            Try 
+                Dim result As Integer = 0
+                result = (result + Me._table1TableAdapter.Update(dataSet.Table1.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Added)))
+                result = (result + Me._table1TableAdapter.Update(dataSet.Table1.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)))
+                result = (result + Me._table1TableAdapter.Update(dataSet.Table1.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)))
+                Return result
+            Catch
+                If (Not (backupDataSet) Is Nothing) Then
+                    dataSet.Clear
+                    dataSet.Merge(backupDataSet)
+                End If
+                Throw
+            End Try
+        End Function
+        
+        '''<summary>
+        '''Update Order Option
+        '''</summary>
+        Public Enum UpdateOrderOption
+            
+            InsertUpdateDelete = 0
+        End Enum
+    End Class
+End Namespace

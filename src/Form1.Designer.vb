@@ -62,7 +62,7 @@ Partial Class Form1
         Me.Button1 = New System.Windows.Forms.Button()
         Me.Panel9 = New System.Windows.Forms.Panel()
         Me.Table1BindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.DataSet = New chestionare.DataSet()
+        Me.DataSet = New chestionare.DatabaseDataSet()
         Me.Table1TableAdapter = New chestionare.DataSetTableAdapters.Table1TableAdapter()
         Me.TableAdapterManager = New chestionare.DataSetTableAdapters.TableAdapterManager()
         Me.Label5 = New System.Windows.Forms.Label()
@@ -584,7 +584,7 @@ Partial Class Form1
     Friend WithEvents Button3 As System.Windows.Forms.Button
     Friend WithEvents Panel8 As System.Windows.Forms.Panel
     Friend WithEvents Panel9 As System.Windows.Forms.Panel
-    Friend WithEvents DataSet As chestionare.DataSet
+    Friend WithEvents DataSet As chestionare.DatabaseDataSet
     Friend WithEvents Table1BindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents Table1TableAdapter As chestionare.DataSetTableAdapters.Table1TableAdapter
     Friend WithEvents TableAdapterManager As chestionare.DataSetTableAdapters.TableAdapterManager

@@ -227,9 +227,9 @@ ErrHandler:
         Label13.Text = intrebari(nr_curent - 1)
         Dim directory As String = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase)
 
-        ' CodeBase is a file URI, so the directory name starts with file:\ and stripping it leaves
-        ' a local path.
-        s2 = directory.Replace("file:\", "")
+        ' CodeBase is a file URI, so the directory name starts with file:\ on Windows and file: under
+        ' Mono; stripping either leaves a local path.
+        s2 = directory.Replace("file:\", "").Replace("file:", "")
         Call Afiseaza_intrebarea()
 
         If butonA = 0 And butonB = 0 And butonC = 0 Then
@@ -265,7 +265,7 @@ ErrHandler:
             Me.Label14.MaximumSize = Me.Label7.MaximumSize
         Else
             Me.Label14.MaximumSize = Me.Label9.MaximumSize
-            Me.PictureBox1.BackgroundImage = Image.FromFile(s2 & "\imgs\" & ds.Tables("Table1").Rows(0).Item("Imagine"))
+            Me.PictureBox1.BackgroundImage = Image.FromFile(System.IO.Path.Combine(s2, "imgs", ds.Tables("Table1").Rows(0).Item("Imagine")))
         End If
         Me.Label14.Text = ds.Tables("Table1").Rows(0).Item("Intrebare")
         Me.Label20.Text = ds.Tables("Table1").Rows(0).Item("Var_a") & ";"
