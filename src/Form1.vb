@@ -259,7 +259,8 @@ ErrHandler:
         ds.Clear()
         da.Fill(ds, "Table1")
         ' With no picture the text may use Label7's 800-pixel width; otherwise Label9's 400 keeps
-        ' it left of the picture at x 416.
+        ' it left of the picture at x 416. The last question's picture is released once replaced.
+        Dim imagine_veche As Image = Me.PictureBox1.BackgroundImage
         If ds.Tables("Table1").Rows(0).Item("Imagine") = "none" Then
             Me.PictureBox1.BackgroundImage = Nothing
             Me.Label14.MaximumSize = Me.Label7.MaximumSize
@@ -267,6 +268,7 @@ ErrHandler:
             Me.Label14.MaximumSize = Me.Label9.MaximumSize
             Me.PictureBox1.BackgroundImage = Image.FromFile(System.IO.Path.Combine(s2, "imgs", ds.Tables("Table1").Rows(0).Item("Imagine")))
         End If
+        If imagine_veche IsNot Nothing Then imagine_veche.Dispose()
         Me.Label14.Text = ds.Tables("Table1").Rows(0).Item("Intrebare")
         Me.Label20.Text = ds.Tables("Table1").Rows(0).Item("Var_a") & ";"
         Me.Label21.Text = ds.Tables("Table1").Rows(0).Item("Var_b") & ";"
