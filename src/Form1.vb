@@ -5,7 +5,7 @@ Public Class Form1
     Private intrebari(25) As Integer
     Dim i As Byte
     Dim strQuery As String
-    Public s2 As String
+    Public director_program As String
     Public rasp_gresite(4) As Integer
     Dim min As Integer
     Dim sec As Integer
@@ -229,7 +229,7 @@ ErrHandler:
 
         ' CodeBase is a file URI, so the directory name starts with file:\ on Windows and file: under
         ' Mono; stripping either leaves a local path.
-        s2 = directory.Replace("file:\", "").Replace("file:", "")
+        director_program = directory.Replace("file:\", "").Replace("file:", "")
         Call Afiseaza_intrebarea()
 
         If butonA = 0 And butonB = 0 And butonC = 0 Then
@@ -245,7 +245,7 @@ ErrHandler:
     Public sSQL As String
 
     Public Sub Afiseaza_intrebarea()
-        con.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & s2 & "\xact\yact.snv;"
+        con.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & director_program & "\xact\yact.snv;"
 
         con.Open()
 
@@ -266,7 +266,7 @@ ErrHandler:
             Me.Label14.MaximumSize = Me.Label7.MaximumSize
         Else
             Me.Label14.MaximumSize = Me.Label9.MaximumSize
-            Me.PictureBox1.BackgroundImage = Image.FromFile(System.IO.Path.Combine(s2, "imgs", ds.Tables("Table1").Rows(0).Item("Imagine")))
+            Me.PictureBox1.BackgroundImage = Image.FromFile(System.IO.Path.Combine(director_program, "imgs", ds.Tables("Table1").Rows(0).Item("Imagine")))
         End If
         If imagine_veche IsNot Nothing Then imagine_veche.Dispose()
         Me.Label14.Text = ds.Tables("Table1").Rows(0).Item("Intrebare")
