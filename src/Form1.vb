@@ -4,7 +4,6 @@ Public Class Form1
     Dim tmp_a, tmp_b, tmp_c As Byte
     Private intrebari(25) As Integer
     Dim i As Byte
-    Dim strQuery As String
     Public director_program As String
     Public rasp_gresite(4) As Integer
     Dim min As Integer
@@ -165,9 +164,8 @@ ErrHandler:
     End Sub
 
     Private Sub Form1_SizeChanged(sender As Object, e As EventArgs) Handles Me.SizeChanged
-        Dim w, h, fw As Integer
+        Dim w, fw As Integer
         w = Panel9.Size.Width
-        h = Me.Size.Height
         fw = Me.Size.Width
 
         ' Centres Panel9 horizontally, shifted 8 pixels left; e.g. fw 1203 and w 1003 give x 92.

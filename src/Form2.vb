@@ -1,7 +1,5 @@
 Public Class Form2
 
-    Private i As Byte
-
     Private Sub Form2_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         ' Closing the result screen also closes the main test window.
